@@ -135,13 +135,14 @@ Friend Class frmUTM
 		Dim PROB1, PROB2 As Double
 		Dim MI As Double
 		
-		LAT = txtLATI.Text
+		' Lines splits at CR LF and at the bare LF that Mono's text box keeps for typed and pasted lines.
+		LAT = Join(txtLATI.Lines, ControlChars.NewLine)
 		If LAT = "" Then
 			MsgBox("Latitude not found")
 			Exit Sub
 		End If
 		
-		LON = txtLONG.Text
+		LON = Join(txtLONG.Lines, ControlChars.NewLine)
 		If LON = "" Then
 			MsgBox("Longitude not found")
 			Exit Sub
