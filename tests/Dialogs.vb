@@ -1,6 +1,3 @@
-Imports System.Collections.Generic
-Imports System.Reflection
-
 ' Drives the main window as a user does, and answers the modal dialogs that its clicks open.
 Module Dialogs
 
