@@ -107,6 +107,7 @@ Friend Class frmUTM
 				If PROBI = 0 Then
 					MsgBox("Error in file format")
 					COLN = 0
+					FLAG = -1
 					FileClose(1)
 					Exit Sub
 				End If
@@ -240,9 +241,10 @@ Friend Class frmUTM
 	
 	Private Sub cbSAVE_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbSAVE.Click
 		
-		' Saving needs an input file chosen first and writes the results of the last conversion.
+		' Saving needs an input file chosen first and writes the results of the last conversion,
+		' which must have ended without an error.
 		FIL2 = FIL1
-		If FIL2 = "" Then Exit Sub
+		If FIL2 = "" Or FLAG <> 0 Then Exit Sub
 		
         diaSAVE.InitialDirectory = TEKPAP
         diaSAVE.Filter = "(*.txt)|*.txt|(*.*)|*.*" ' тип файла данных

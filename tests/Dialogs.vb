@@ -12,7 +12,7 @@ Module Dialogs
 		GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {New KeyEventArgs(Keys.D1)})
 	End Sub
 
-	' Clicks a button or menu item; answer gets the dialog that the click opens.
+	' Clicks a button or menu item; answer gets the dialog that the click opens, if it opens one.
 	Sub Answer(ByVal item As Object, ByVal answer As Action(Of Form))
 		Dim t As New Timer With {.Interval = 300}
 		AddHandler t.Tick, Sub()
@@ -21,6 +21,7 @@ Module Dialogs
 		End Sub
 		t.Start()
 		item.PerformClick()
+		t.Stop()
 	End Sub
 
 	' The text of the message box that the click opens; Mono's box keeps it in a private field.

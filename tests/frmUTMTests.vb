@@ -66,13 +66,15 @@ Public Class frmUTMTests
 	<Theory>
 	<InlineData("55°45'0"" 37°36'0""|55.75 37.6|", "Error in latitude, line 2")>
 	<InlineData("55°45'0""|", "Error in file format")>
-	Sub AutomaticReportsABadLine(ByVal text As String, ByVal expected As String)
+	Sub AutomaticReportsABadLineAndSavesNothing(ByVal text As String, ByVal expected As String)
 		Dim source = Path.GetTempFileName() & ".txt"
 		File.WriteAllText(source, Replace(text, "|", vbLf))
 		Dim f = MainForm()
 		f.mnuAUTO.PerformClick()
 		ChooseFile(f.cbOPEN, source)
 		Assert.Equal(expected, Message(f.cbAUTO))
+		ChooseFile(f.cbSAVE, source & ".utm")
+		Assert.False(File.Exists(source & ".utm"))
 	End Sub
 
 	<Fact>
