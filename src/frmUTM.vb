@@ -320,8 +320,6 @@ Friend Class frmUTM
 	End Sub
 
     Private Sub txtDOLDEC_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtDOLDEC.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim P As Double
         Dim G As Double
         Dim M As Double
@@ -334,28 +332,20 @@ Friend Class frmUTM
     End Sub
 
     Private Sub txtDOLGRAD_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtDOLGRAD.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' Each minutes, degrees or seconds box rebuilds the decimal value, and each decimal box
         ' rebuilds the three boxes, so the side edited last wins.
         txtDOLDEC.Text = Str(Val(txtDOLGRAD.Text) + Val(txtDOLMIN.Text) / 60 + Val(txtDOLSEK.Text) / 3600)
     End Sub
 		
     Private Sub txtDOLMIN_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtDOLMIN.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         txtDOLDEC.Text = Str(Val(txtDOLGRAD.Text) + Val(txtDOLMIN.Text) / 60 + Val(txtDOLSEK.Text) / 3600)
     End Sub
 		
     Private Sub txtDOLSEK_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtDOLSEK.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         txtDOLDEC.Text = Str(Val(txtDOLGRAD.Text) + Val(txtDOLMIN.Text) / 60 + Val(txtDOLSEK.Text) / 3600)
     End Sub
 		
     Private Sub txtWIRDEC_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtWIRDEC.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim P As Double
         Dim G As Double
         Dim M As Double
@@ -368,20 +358,14 @@ Friend Class frmUTM
     End Sub
 		
     Private Sub txtWIRGRAD_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtWIRGRAD.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         txtWIRDEC.Text = Str(Val(txtWIRGRAD.Text) + Val(txtWIRMIN.Text) / 60 + Val(txtWIRSEK.Text) / 3600)
     End Sub
 
     Private Sub txtWIRMIN_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtWIRMIN.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         txtWIRDEC.Text = Str(Val(txtWIRGRAD.Text) + Val(txtWIRMIN.Text) / 60 + Val(txtWIRSEK.Text) / 3600)
     End Sub
 		
     Private Sub txtWIRSEK_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtWIRSEK.KeyUp
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
         txtWIRDEC.Text = Str(Val(txtWIRGRAD.Text) + Val(txtWIRMIN.Text) / 60 + Val(txtWIRSEK.Text) / 3600)
     End Sub
 	
