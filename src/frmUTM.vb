@@ -88,7 +88,7 @@ Friend Class frmUTM
 		COLN = 0
 		If FIL1 = "" Then Exit Sub
         FileOpen(1, FIL1, OpenMode.Input)
-        Dim LAT, S As String
+        Dim S As String
         Dim PROBI As Double
 
         ' Rows fill indices 1 to 4000; index 0 stays unused and rows past 4000 are dropped.
@@ -115,11 +115,9 @@ Friend Class frmUTM
 			
 			COLN = COLN + 1
 			
-			LAT = Microsoft.VisualBasic.Left(S, PROBI - 1)
-			WIRO(COLN) = Trim(LAT)
+			WIRO(COLN) = Trim(Microsoft.VisualBasic.Left(S, PROBI - 1))
 			
-			LAT = Mid(S, PROBI + 1)
-			DOLG(COLN) = Trim(LAT)
+			DOLG(COLN) = Trim(Mid(S, PROBI + 1))
 			
 		Loop 
 
@@ -132,7 +130,7 @@ Friend Class frmUTM
 	
 	Private Sub cbCLIP_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbCLIP.Click
 		
-		Dim LAT, LON, SOS, DLI, ENT As String
+		Dim LAT, LON, ENT As String
 		Dim PROB1, PROB2 As Double
 		Dim MI As Double
 		
@@ -162,14 +160,12 @@ Friend Class frmUTM
 			If PROB1 = 0 Or PROB2 = 0 Then Exit Do
 			COLN = COLN + 1
 			
-			DLI = Microsoft.VisualBasic.Left(LAT, PROB1 - 1)
+			WIRO(COLN) = Microsoft.VisualBasic.Left(LAT, PROB1 - 1)
 			' Skips both characters of the CR LF pair.
 			LAT = Mid(LAT, PROB1 + 2)
-			WIRO(COLN) = DLI
 			
-			SOS = Microsoft.VisualBasic.Left(LON, PROB2 - 1)
+			DOLG(COLN) = Microsoft.VisualBasic.Left(LON, PROB2 - 1)
 			LON = Mid(LON, PROB2 + 2)
-			DOLG(COLN) = SOS
 			
 		Loop Until LAT = "" Or LON = "" Or COLN >= 4000
 		
@@ -320,12 +316,10 @@ Friend Class frmUTM
 	End Sub
 
     Private Sub txtDOLDEC_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtDOLDEC.KeyUp
-        Dim P As Double
         Dim G As Double
         Dim M As Double
         Dim S As Double
-        P = Val(txtDOLDEC.Text)
-        DECDOLI(P, G, M, S)
+        DECDOLI(Val(txtDOLDEC.Text), G, M, S)
         txtDOLGRAD.Text = Str(G)
         txtDOLMIN.Text = Str(M)
         txtDOLSEK.Text = Str(S)
@@ -346,12 +340,10 @@ Friend Class frmUTM
     End Sub
 		
     Private Sub txtWIRDEC_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtWIRDEC.KeyUp
-        Dim P As Double
         Dim G As Double
         Dim M As Double
         Dim S As Double
-        P = Val(txtWIRDEC.Text)
-        DECDOLI(P, G, M, S)
+        DECDOLI(Val(txtWIRDEC.Text), G, M, S)
         txtWIRGRAD.Text = Str(G)
         txtWIRMIN.Text = Str(M)
         txtWIRSEK.Text = Str(S)
@@ -510,8 +502,6 @@ Friend Class frmUTM
 		Dim DOL As Double
 		Dim EASTING As Double
 		Dim NORTHING As Double
-		Dim LNOR As String
-		Dim LDOL As String
 		Dim MI As Double
 
         ' Reset here because only failures set FLAG. On an error, points before the bad line are
@@ -520,17 +510,15 @@ Friend Class frmUTM
 		
 		For MI = 1 To COLN
 			
-			LNOR = WIRO(MI)
 			'1 этап-перевод в десятеричные градусы
-			Call RAZBOR(LNOR, WIR)
+			Call RAZBOR(WIRO(MI), WIR)
             If WIR = -360 Then
                 MsgBox("Error in latitude, line" & Str(MI))
                 FLAG = -1
                 Exit For
             End If
 			'2 перевод в Десятеричные градусов
-			LDOL = DOLG(MI)
-			Call RAZBOR(LDOL, DOL)
+			Call RAZBOR(DOLG(MI), DOL)
             If DOL = -360 Then
                 MsgBox("Error in longitude, line" & Str(MI))
                 FLAG = -1
